@@ -1,0 +1,54 @@
+Imports IntraSell_DLL
+
+Public Class FormSettings
+
+    ''' <summary>
+    ''' This is Shared, so it can run without opening the dialog.
+    ''' </summary>
+    Public Shared Sub LoadSettings()
+        Dim Settings As New ClassSettings
+        My.Settings.intrasell_daten_2ConnectionString = Settings.Read("intrasell_daten_2_ConnectionString")
+        My.Settings.Magento_password = Settings.Read("MagentoSync.Magento_password")
+        My.Settings.Magento_username = Settings.Read("MagentoSync.Magento_username")
+        My.Settings.MandantNr = Settings.Read("Magento2ync.MandantNr")
+        My.Settings.productimages = Settings.Read("Magento2Sync.productimages")
+    End Sub
+
+    ' On Form load
+    Private Sub FormStartMagento2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A failed read only shows its message, so the form still opens and any earlier values in
+        ' My.Settings stay in place.
+        Try
+            LoadSettings()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    ' ON Speichern Klick
+    Private Sub ButtonSpeichern_Click(sender As System.Object, e As System.EventArgs) Handles ButtonSpeichern.Click
+        Try
+            ' Schreiben
+            Dim Settings As New ClassSettings
+
+            Settings.Write("Magento2Sync.Magento2_Bearer", TextBoxMagento_Username.Text)
+            Settings.Write("Magento2Sync.Store_Id", TextBoxStoreId.Text)
+            Settings.Write("Magento2Sync.Website_Id", TextBoxWebSiteId.Text)
+            Settings.Write("Magento2Sync.Root_Category_Id", TextBoxRootCategoryId.Text)
+            Settings.Write("Magento2Sync.productimages", TextBoxProductImagesFolder.Text)
+
+            ' Lesen
+            FormStartMagento2_Load(Nothing, Nothing)
+
+            ' The dialog closes only if every write and the reload succeed; on an exception the
+            ' message is shown and the form stays open with the entered values.
+            Me.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ButtonAbbrechen_Click(sender As System.Object, e As System.EventArgs) Handles ButtonAbbrechen.Click
+        Me.Close()
+    End Sub
+End Class
