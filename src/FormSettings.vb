@@ -31,7 +31,8 @@ Public Class FormSettings
             ' Schreiben
             Dim Settings As New ClassSettings
 
-            Settings.Write("Magento2Sync.Magento2_Bearer", TextBoxMagento_Username.Text)
+            Settings.Write("MagentoSync.Magento_username", TextBoxMagento_Username.Text)
+            Settings.Write("MagentoSync.Magento_password", TextBoxMagento_Password.Text)
             Settings.Write("Magento2Sync.Store_Id", TextBoxStoreId.Text)
             Settings.Write("Magento2Sync.Website_Id", TextBoxWebSiteId.Text)
             Settings.Write("Magento2Sync.Root_Category_Id", TextBoxRootCategoryId.Text)
