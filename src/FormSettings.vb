@@ -10,7 +10,7 @@ Public Class FormSettings
         My.Settings.intrasell_daten_2ConnectionString = Settings.Read("intrasell_daten_2_ConnectionString")
         My.Settings.Magento_password = Settings.Read("MagentoSync.Magento_password")
         My.Settings.Magento_username = Settings.Read("MagentoSync.Magento_username")
-        My.Settings.MandantNr = Settings.Read("Magento2ync.MandantNr")
+        My.Settings.MandantNr = Settings.Read("Magento2Sync.MandantNr")
         My.Settings.productimages = Settings.Read("Magento2Sync.productimages")
     End Sub
 
@@ -20,6 +20,13 @@ Public Class FormSettings
         ' My.Settings stay in place.
         Try
             LoadSettings()
+            Dim Settings As New ClassSettings
+            TextBoxWebSiteId.Text = Settings.Read("Magento2Sync.Website_Id")
+            TextBoxStoreId.Text = Settings.Read("Magento2Sync.Store_Id")
+            TextBoxRootCategoryId.Text = Settings.Read("Magento2Sync.Root_Category_Id")
+            TextBoxProductImagesFolder.Text = My.Settings.productimages
+            TextBoxMagento_Username.Text = My.Settings.Magento_username
+            TextBoxMagento_Password.Text = My.Settings.Magento_password
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

@@ -21,7 +21,7 @@ Public Class FormSettingsTests
         Settings.Write("intrasell_daten_2_ConnectionString", "Server=db;Database=intrasell_daten_2")
         Settings.Write("MagentoSync.Magento_password", "secret")
         Settings.Write("MagentoSync.Magento_username", "shop")
-        Settings.Write("Magento2ync.MandantNr", "7")
+        Settings.Write("Magento2Sync.MandantNr", "7")
         Settings.Write("Magento2Sync.productimages", "/srv/images")
 
         FormSettings.LoadSettings()
@@ -61,6 +61,25 @@ Public Class FormSettingsTests
         Assert.Equal("shop", MagentoSync.My.Settings.Magento_username)
         Assert.Equal("secret", MagentoSync.My.Settings.Magento_password)
         Assert.Equal("/srv/images", MagentoSync.My.Settings.productimages)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningFillsTheBoxesSoSpeichernKeepsTheStoredValues()
+        Dim Settings As New ClassSettings
+        Dim Keys = {"Magento2Sync.Website_Id", "Magento2Sync.Store_Id", "Magento2Sync.Root_Category_Id",
+                    "Magento2Sync.productimages", "MagentoSync.Magento_username", "MagentoSync.Magento_password"}
+        For Each Key In Keys
+            Settings.Write(Key, Key & " value")
+        Next
+
+        Dim Dialog As New FormSettings
+        Dialog.Show()
+        Dialog.ButtonSpeichern.PerformClick()
+
+        Assert.True(Dialog.IsDisposed)
+        For Each Key In Keys
+            Assert.Equal(Key & " value", Settings.Read(Key))
+        Next
     End Sub
 
     <Fact>
