@@ -15,7 +15,7 @@ Public Class FormSettings
     End Sub
 
     ' On Form load
-    Private Sub FormStartMagento2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A failed read only shows its message, so the form still opens and any earlier values in
         ' My.Settings stay in place.
         Try
@@ -46,7 +46,7 @@ Public Class FormSettings
             Settings.Write("Magento2Sync.productimages", TextBoxProductImagesFolder.Text)
 
             ' Lesen
-            FormStartMagento2_Load(Nothing, Nothing)
+            FormSettings_Load(Nothing, Nothing)
 
             ' The dialog closes only if every write and the reload succeed; on an exception the
             ' message is shown and the form stays open with the entered values.
